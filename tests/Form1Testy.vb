@@ -1,0 +1,57 @@
+Imports JednorownaniowyModelLiniowy.My
+Imports Xunit
+
+Public Class Form1Testy
+
+    ''' <summary>
+    ''' Shows the program's own Form1 with the series typed into column yt and the order p set.
+    ''' </summary>
+    Private Function wpisz(ByVal p As Integer, ByVal ParamArray wartosci() As Double) As JednorownaniowyModelLiniowy.Form1
+        Dim okno = MyProject.Forms.Form1
+        okno.Show()
+        For Each wartosc In wartosci
+            okno.DataGridView1.Rows.Add(wartosc)
+        Next
+        okno.NumericUpDown1.Value = p
+        Return okno
+    End Function
+
+    <Fact>
+    Public Sub Oblicz_dopasowuje_model_metoda_najmniejszych_kwadratow()
+        Dim okno = wpisz(2, 3, 5, 4, 6, 7, 5, 8, 9, 7, 10)
+        Try
+            okno.Button1.PerformClick()
+
+            ' Worked out apart from the code, with exact fractions in Python: a0 = 5039/1778,
+            ' a1 = 63/508, a2 = 2043/3556; y*t for t=2 is 5.177727784026996, błąd for t=9 is 1.1271091113610798.
+            Assert.Equal(3, okno.rzadregresji)
+            Assert.Equal(5039 / 1778, okno.MacierzOstateczna(0), 9)
+            Assert.Equal(63 / 508, okno.MacierzOstateczna(1), 9)
+            Assert.Equal(2043 / 3556, okno.MacierzOstateczna(2), 9)
+            Assert.Null(okno.DataGridView1(1, 1).Value)
+            Assert.Equal(5.177727784026996, CDbl(okno.DataGridView1(1, 2).Value), 9)
+            Assert.Equal(1.1271091113610798, CDbl(okno.DataGridView1(2, 9).Value), 9)
+        Finally
+            okno.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Oblicz_odrzuca_litere_i_za_malo_obserwacji()
+        Dim okno = wpisz(2, 1, 2, 4, 3, 5)
+        Try
+            okno.oblicz()
+            okno.DataGridView1(0, 1).Value = "a"
+            Assert.ThrowsAny(Of Exception)(Sub() okno.oblicz())
+            Assert.Null(okno.MacierzOstateczna)
+            Assert.Null(okno.DataGridView1(1, 4).Value)
+
+            ' Order 2 needs n - 2 >= 3 observations: 4 values are too few.
+            okno.DataGridView1.Rows.RemoveAt(1)
+            Assert.ThrowsAny(Of Exception)(Sub() okno.oblicz())
+            Assert.Null(okno.MacierzOstateczna)
+        Finally
+            okno.Close()
+        End Try
+    End Sub
+End Class
