@@ -20,6 +20,10 @@ Public Class Form1
         End Try
     End Sub
 
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Form2.Show()
+    End Sub
+
     ''' <summary>
     ''' Fits yt = a0 + a1*y(t-1) + ... + ap*y(t-p) to the n rows of column 0:
     ''' MacierzOstateczna = (XᵀX)⁻¹XᵀY, X having a row [1, y(t-1), ..., y(t-p)] and Y the value y(t)

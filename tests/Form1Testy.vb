@@ -54,4 +54,28 @@ Public Class Form1Testy
             okno.Close()
         End Try
     End Sub
+    <Fact>
+    Public Sub Drzewo_prognoz_pokazuje_wspolczynniki_i_prognozy_rekurencyjne()
+        ' y(t) = 1 + 0.5*y(t-1) + 0.2*y(t-2) from 5 and 7: the fit is exact.
+        Dim okno = wpisz(2, 5, 7, 5.5, 5.15, 4.675, 4.3675, 4.11875, 3.932875)
+        okno.NumericUpDown2.Value = 3
+        Try
+            okno.Button1.PerformClick()
+            okno.Button2.PerformClick()
+            Dim drzewo = MyProject.Forms.Form2
+
+            ' The same recursion carried on, worked out apart from the code with exact fractions.
+            Dim oczekiwane() As Double = {3.7901875, 3.68166875, 3.598871875}
+            Assert.StartsWith("a0=", drzewo.DataGridView1(1, 0).Value)
+            Assert.Equal(3, drzewo.Wykres2.Series(0).Points.Count)
+            For j = 1 To 3
+                Assert.Equal(8 + j, CInt(drzewo.DataGridView1(0, j).Value))
+                Assert.Equal(oczekiwane(j - 1), CDbl(drzewo.DataGridView1(1, j).Value), 9)
+                Assert.Equal(oczekiwane(j - 1), drzewo.Wykres2.Series(0).Points(j - 1).YValues(0), 9)
+            Next
+        Finally
+            MyProject.Forms.Form2 = Nothing
+            okno.Close()
+        End Try
+    End Sub
 End Class
