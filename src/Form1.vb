@@ -126,9 +126,55 @@ Public Class Form1
         Return wynik
     End Function
 
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Form3.ShowDialog()
+    End Sub
+
     ''' <summary>
-    ''' Called by Form3: 0 for Anuluj, 1 to 5 for the option chosen there.
+    ''' Called by Form3: 0 for Anuluj, 1 to 5 for the option chosen there, whose lines are written
+    ''' to the CSV file the user names.
     ''' </summary>
     Public Sub wyborZapisu(ByVal wybor As Integer)
+        If wybor = 0 Then Return
+        Try
+            Using okno As New SaveFileDialog With {.Filter = "Pliki CSV (*.csv)|*.csv"}
+                If okno.ShowDialog() = DialogResult.OK Then
+                    IO.File.WriteAllLines(okno.FileName, daneEksportu(wybor))
+                End If
+            End Using
+        Catch ex As Exception
+            MsgBox("Error: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The lines of option 1 to 5, values separated by ";" as the grids show them, the first line
+    ''' naming the columns. Option 4 shows Form2 first, so that its forecasts exist.
+    ''' </summary>
+    Public Function daneEksportu(ByVal wybor As Integer) As List(Of String)
+        Dim wiersze As New List(Of String)
+        Select Case wybor
+            Case 1 To 3
+                Dim kolumny() As Integer = If(wybor = 1, {0, 1, 2}, {wybor - 1})
+                dopisz(wiersze, DataGridView1, kolumny, 0, DataGridView1.Rows.Count - 2)
+            Case 4
+                Form2.Show()
+                dopisz(wiersze, Form2.DataGridView1, {0, 1}, 1, Form2.DataGridView1.Rows.Count - 1)
+            Case 5
+                wiersze.Add("współczynnik;wartość")
+                For k = 0 To MacierzOstateczna.Length - 1
+                    wiersze.Add("a" & k & ";" & MacierzOstateczna(k).ToString)
+                Next
+        End Select
+        Return wiersze
+    End Function
+
+    Private Sub dopisz(ByVal wiersze As List(Of String), ByVal siatka As DataGridView, ByVal kolumny() As Integer,
+                       ByVal pierwszy As Integer, ByVal ostatni As Integer)
+        wiersze.Add(String.Join(";", kolumny.Select(Function(k) siatka.Columns(k).HeaderText)))
+        For i = pierwszy To ostatni
+            Dim wiersz As DataGridViewRow = siatka.Rows(i)
+            wiersze.Add(String.Join(";", kolumny.Select(Function(k) wiersz.Cells(k).FormattedValue)))
+        Next
     End Sub
 End Class

@@ -16,9 +16,11 @@ Public Class Form1Testy
         Return okno
     End Function
 
+    Private ReadOnly szereg() As Double = {3, 5, 4, 6, 7, 5, 8, 9, 7, 10}
+
     <Fact>
     Public Sub Oblicz_dopasowuje_model_metoda_najmniejszych_kwadratow()
-        Dim okno = wpisz(2, 3, 5, 4, 6, 7, 5, 8, 9, 7, 10)
+        Dim okno = wpisz(2, szereg)
         Try
             okno.Button1.PerformClick()
 
@@ -73,6 +75,47 @@ Public Class Form1Testy
                 Assert.Equal(oczekiwane(j - 1), CDbl(drzewo.DataGridView1(1, j).Value), 9)
                 Assert.Equal(oczekiwane(j - 1), drzewo.Wykres2.Series(0).Points(j - 1).YValues(0), 9)
             Next
+        Finally
+            MyProject.Forms.Form2 = Nothing
+            okno.Close()
+        End Try
+    End Sub
+    <Fact>
+    Public Sub Eksport_sklada_wiersze_kazdej_opcji()
+        Dim okno = wpisz(2, szereg)
+        Try
+            okno.Button1.PerformClick()
+
+            ' The values are those of Oblicz_dopasowuje_model_metoda_najmniejszych_kwadratow; the
+            ' forecast a0 + a1*10 + a2*7 = 8.095894263217097 was worked out the same way.
+            Dim wszystko = okno.daneEksportu(1)
+            Assert.Equal(11, wszystko.Count)
+            Assert.Equal("yt;y*t;błąd", wszystko(0))
+            Assert.Equal("3;;", wszystko(1))
+            Dim ostatni() As String = wszystko(10).Split(";"c)
+            Assert.Equal(10, CDbl(ostatni(0)))
+            Assert.Equal(10 - 1.1271091113610798, CDbl(ostatni(1)), 9)
+            Assert.Equal(1.1271091113610798, CDbl(ostatni(2)), 9)
+
+            Dim prognozy = okno.daneEksportu(2)
+            Assert.Equal("y*t", prognozy(0))
+            Assert.Equal(5.177727784026996, CDbl(prognozy(3)), 9)
+
+            Dim bledy = okno.daneEksportu(3)
+            Assert.Equal("błąd", bledy(0))
+            Assert.Equal(4 - 5.177727784026996, CDbl(bledy(3)), 9)
+
+            Dim drzewo = okno.daneEksportu(4)
+            Assert.Equal(2, drzewo.Count)
+            Assert.Equal("numer;prognoza", drzewo(0))
+            Assert.Equal("11", drzewo(1).Split(";"c)(0))
+            Assert.Equal(8.095894263217097, CDbl(drzewo(1).Split(";"c)(1)), 9)
+
+            Dim wspolczynniki = okno.daneEksportu(5)
+            Assert.Equal(4, wspolczynniki.Count)
+            Assert.Equal("współczynnik;wartość", wspolczynniki(0))
+            Assert.StartsWith("a2;", wspolczynniki(3))
+            Assert.Equal(2043 / 3556, CDbl(wspolczynniki(3).Substring(3)), 9)
         Finally
             MyProject.Forms.Form2 = Nothing
             okno.Close()
