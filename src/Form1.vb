@@ -24,6 +24,10 @@ Public Class Form1
         Form2.Show()
     End Sub
 
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Form3.ShowDialog()
+    End Sub
+
     ''' <summary>
     ''' Fits yt = a0 + a1*y(t-1) + ... + ap*y(t-p) to the n rows of column 0:
     ''' MacierzOstateczna = (XᵀX)⁻¹XᵀY, X having a row [1, y(t-1), ..., y(t-p)] and Y the value y(t)
@@ -125,10 +129,6 @@ Public Class Form1
         Next
         Return wynik
     End Function
-
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Form3.ShowDialog()
-    End Sub
 
     ''' <summary>
     ''' Called by Form3: 0 for Anuluj, 1 to 5 for the option chosen there, whose lines are written
