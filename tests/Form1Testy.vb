@@ -56,6 +56,7 @@ Public Class Form1Testy
             okno.Close()
         End Try
     End Sub
+
     <Fact>
     Public Sub Drzewo_prognoz_pokazuje_wspolczynniki_i_prognozy_rekurencyjne()
         ' y(t) = 1 + 0.5*y(t-1) + 0.2*y(t-2) from 5 and 7: the fit is exact.
@@ -80,6 +81,7 @@ Public Class Form1Testy
             okno.Close()
         End Try
     End Sub
+
     <Fact>
     Public Sub Eksport_sklada_wiersze_kazdej_opcji()
         Dim okno = wpisz(2, szereg)
