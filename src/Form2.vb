@@ -132,6 +132,12 @@ Public Class Form2
 
         Next
 
+        ' One forecast, or equal ones, give a zero range that the axis cannot scale: widen it.
+        If minY = maxY Then
+            minY = minY - 1
+            maxY = maxY + 1
+        End If
+
         'Menadżer wykresów
         Wykres2.ChartAreas(0).AxisY.LabelStyle.Format = "N2"
         Wykres2.ChartAreas(0).AxisY.Minimum = Val(minY)

@@ -76,6 +76,14 @@ Public Class Form1Testy
                 Assert.Equal(oczekiwane(j - 1), CDbl(drzewo.DataGridView1(1, j).Value), 9)
                 Assert.Equal(oczekiwane(j - 1), drzewo.Wykres2.Series(0).Points(j - 1).YValues(0), 9)
             Next
+
+            ' A single forecast still leaves the Y axis a range to scale.
+            MyProject.Forms.Form2 = Nothing
+            okno.NumericUpDown2.Value = 1
+            okno.Button1.PerformClick()
+            okno.Button2.PerformClick()
+            Dim os = MyProject.Forms.Form2.Wykres2.ChartAreas(0).AxisY
+            Assert.True(os.Minimum < os.Maximum)
         Finally
             MyProject.Forms.Form2 = Nothing
             okno.Close()
