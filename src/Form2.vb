@@ -76,7 +76,6 @@ Public Class Form2
 
             Next
 
-            Dim licz As Integer = 0
             ' Coral marks lag cells that are themselves forecasts: from row rzadregresji on all
             ' lags are, before that only the first i-1.
             For i = 1 To DataGridView1.Rows.Count - 1
