@@ -139,8 +139,8 @@ Public Class Form2
 
         'Menadżer wykresów
         Wykres2.ChartAreas(0).AxisY.LabelStyle.Format = "N2"
-        Wykres2.ChartAreas(0).AxisY.Minimum = Val(minY)
-        Wykres2.ChartAreas(0).AxisY.Maximum = Val(maxY)
+        Wykres2.ChartAreas(0).AxisY.Minimum = minY
+        Wykres2.ChartAreas(0).AxisY.Maximum = maxY
 
         If Form1.liczbaporgnoz <= 20 Then
             Wykres2.Series(0).IsValueShownAsLabel = True
