@@ -10,7 +10,7 @@ Public Class Form1
     ''' </summary>
     Public MacierzOstateczna() As Double
 
-    Public liczbaporgnoz As Integer
+    Public liczbaprognoz As Integer
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
@@ -69,7 +69,7 @@ Public Class Form1
             MacierzOstateczna(k) = wspolczynniki(k, 0)
         Next
         rzadregresji = p + 1
-        liczbaporgnoz = NumericUpDown2.Value
+        liczbaprognoz = NumericUpDown2.Value
 
         For t = p To n - 1
             DataGridView1.Rows(t).Cells(1).Value = dopasowane(t - p, 0)

@@ -50,7 +50,7 @@ Public Class Form2
 
             ' Each forecast is appended to the history, so later steps use earlier forecasts as
             ' lags; e.g. a0=1, a1=0.5, a2=0.2 on history 5, 7 gives 1+0.5*7+0.2*5=5.5.
-            For j = 1 To Form1.liczbaporgnoz
+            For j = 1 To Form1.liczbaprognoz
 
                 DataGridView1.Rows.Add()
 
@@ -111,11 +111,11 @@ Public Class Form2
         maxY = Nothing
 
         ' Seeding with the last value needs a non-empty list; the scan covers only the
-        ' liczbaporgnoz forecasts.
+        ' liczbaprognoz forecasts.
         minY = prognozyOstateczne(prognozyOstateczne.Count - 1)
         maxY = prognozyOstateczne(prognozyOstateczne.Count - 1)
 
-        For i = prognozyOstateczne.Count - 1 To prognozyOstateczne.Count - Form1.liczbaporgnoz Step -1
+        For i = prognozyOstateczne.Count - 1 To prognozyOstateczne.Count - Form1.liczbaprognoz Step -1
 
             If prognozyOstateczne(i) < minY Then
                 minY = prognozyOstateczne(i)
@@ -123,7 +123,7 @@ Public Class Form2
 
         Next
 
-        For i = prognozyOstateczne.Count - 1 To prognozyOstateczne.Count - Form1.liczbaporgnoz Step -1
+        For i = prognozyOstateczne.Count - 1 To prognozyOstateczne.Count - Form1.liczbaprognoz Step -1
 
             If prognozyOstateczne(i) > maxY Then
                 maxY = prognozyOstateczne(i)
@@ -142,7 +142,7 @@ Public Class Form2
         Wykres2.ChartAreas(0).AxisY.Minimum = minY
         Wykres2.ChartAreas(0).AxisY.Maximum = maxY
 
-        If Form1.liczbaporgnoz <= 20 Then
+        If Form1.liczbaprognoz <= 20 Then
             Wykres2.Series(0).IsValueShownAsLabel = True
             Wykres2.Series(0).LabelFormat = "N5"
             Wykres2.Series(0).MarkerStyle = MarkerStyle.Square
