@@ -7,7 +7,7 @@ Public Class Form2
     ''' Runs when Form2 is constructed, so it takes Form1's row count at that moment; the last row
     ''' is not counted, matching the history loop below.
     ''' </summary>
-    Dim kontroler As Integer = Form1.DataGridView1.Rows.Count - 1
+    Dim liczbaObserwacji As Integer = Form1.DataGridView1.Rows.Count - 1
 
 
     Dim prognozyOstateczne As New List(Of Double)
@@ -55,7 +55,7 @@ Public Class Form2
                 DataGridView1.Rows.Add()
 
 
-                DataGridView1.Rows(j).Cells(0).Value = kontroler + j
+                DataGridView1.Rows(j).Cells(0).Value = liczbaObserwacji + j
                 Dim prognoza As Double = Form1.MacierzOstateczna(0)
 
                 For k = 1 To Form1.rzadregresji - 1
